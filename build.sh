@@ -1,0 +1,9 @@
+#!/usr/bin/env bash
+# Builds every project of the repository; "./build.sh test" then runs all the tests under Mono.
+set -euo pipefail
+cd "$(dirname "$0")"
+dotnet build TapManager.sln -nologo -v quiet
+if [ "${1:-}" = "test" ]; then
+    runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+    mono "$runner" tests/bin/Debug/net48/Tests.dll -noshadow
+fi
