@@ -5,5 +5,8 @@ cd "$(dirname "$0")"
 dotnet build TapManager.sln -nologo -v quiet
 if [ "${1:-}" = "test" ]; then
     runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-    mono "$runner" tests/bin/Debug/net48/Tests.dll -noshadow
+    # Mono keeps the registry under $HOME/.mono: the tests write theirs in a throw-away home.
+    testhome=$(mktemp -d)
+    trap 'rm -rf "$testhome"' EXIT
+    HOME="$testhome" mono "$runner" tests/bin/Debug/net48/Tests.dll -noshadow
 fi
