@@ -5,8 +5,9 @@ cd "$(dirname "$0")"
 dotnet build TapManager.sln -nologo -v quiet
 if [ "${1:-}" = "test" ]; then
     runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-    # Mono keeps the registry under $HOME/.mono: the tests write theirs in a throw-away home.
+    # Mono keeps the registry under $HOME/.mono: the tests write theirs in a throw-away home;
+    # MONO_IOMAP lets cyroRex's backslash paths work, as when the program runs.
     testhome=$(mktemp -d)
     trap 'rm -rf "$testhome"' EXIT
-    HOME="$testhome" mono "$runner" tests/bin/Debug/net48/Tests.dll -noshadow
+    HOME="$testhome" MONO_IOMAP=all mono "$runner" tests/bin/Debug/net48/Tests.dll -noshadow
 fi
