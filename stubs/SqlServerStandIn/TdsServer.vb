@@ -41,6 +41,7 @@ Public Class TdsServer
         Try
             Do
                 Dim client As TcpClient = listener.AcceptTcpClient
+                client.NoDelay = True
                 SyncLock clients
                     clients.Add(client)
                 End SyncLock
