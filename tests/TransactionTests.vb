@@ -139,6 +139,15 @@ Public Class TransactionTests
         If expected > 0 Then Assert.Equal({1, 11, 0}, {t.IdxJobSite, t.IdxID2, t.IdxGeneratedBy})
     End Sub
 
+    <Fact>
+    Public Sub GetUserIDFromiButtonNumberTakesTheRegisteredClock()
+        db.Scalar("INSERT INTO tblClocks (NameClock, ProductNumber, SerialNumber, MfgDate, FirmwareVersion, LastImportDate, CloudEnabled, idxJobsite, Location, LocationEnable) VALUES (N'Back Door', N'2880', N'54321', N'2025-01-15', N'1.0', N'', 0, 1, N'Main Office', 0)")
+        db.Scalar("INSERT INTO ppClocks (idxClock, idxPayPeriod, Active) VALUES (2, 0, 1)")
+        Dim t As New Transaction(cnn) With {.Status = 1, .TransDate = New DateTime(2026, 3, 11, 8, 7, 0)}
+        Assert.Equal(1, t.GetUserIDFromiButtonNumber("7F00000ABC123401", "North Site", "2880", "54321", 0))
+        Assert.Equal(2, t.IdxClock)
+    End Sub
+
     <Theory>
     <InlineData("1002", "012345", 2, 1)>
     <InlineData("1002", "099999", 2, 0)>

@@ -893,10 +893,10 @@ Public Class Transaction
                     Return -33
                 End Try
                 Try
-                    Dim dt2 As DataTable = taClocks.GetDataByPNandSN(PN, SN)
-                    If dt2.Rows.Count > 0 Then
+                    Dim clockIdx As Integer? = taClocks.GetidxClockByPNandSN(PN, SN)
+                    If clockIdx.HasValue Then
                         'Clocks found
-                        IdxClock = CInt(dt2.Rows(0)("idxClock"))
+                        IdxClock = clockIdx.Value
                     Else
                         ' A clock not found by part and serial number falls back to clock 1; a
                         ' failed query returns -44.
