@@ -43,6 +43,7 @@ Public Class DataPath
             Return _dataFolder
         End Get
         Set(value As String)
+            If value <> "" AndAlso Not value.EndsWith("\") Then value &= "\" ' Ends in a separator, as the registry's value does: callers append "Tap" directly.
             _dataFolder = value
 
             ' Backslashes are stripped from the root: "C:\Data\TP" gives "C:", while

@@ -503,7 +503,7 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
                             If SetupDiGetDeviceInterfaceDetail(DeviceInfoTable, InterfaceDataStructure, DetailedDataBuffer, DetailedLength, IntPtr.Zero, IntPtr.Zero) = True Then
                                 Dim pdevicePathIntPtr As IntPtr
                                 ' DevicePath starts right after the 4-byte cbSize field.
-                                pdevicePathIntPtr = New IntPtr(DetailedDataBuffer.ToInt32() + 4) 'The path string starts at DetailedDataBuffer + 4 bytes
+                                pdevicePathIntPtr = New IntPtr(DetailedDataBuffer.ToInt64() + 4) 'The path string starts at DetailedDataBuffer + 4 bytes
 
                                 DevicePath = Marshal.PtrToStringUni(pdevicePathIntPtr) 'Now the devicePathStringBuilder contains something like "\\?\usb#vid_04d8&pid_000a#9&2764b1ee&0&3#{a5dcbf10-6530-11d2-901f-00c04fb951ed}" 'Save the device path string, which is needed when you later try and open the entry point to talk to the USB device.
                                 SetupDiDestroyDeviceInfoList(DeviceInfoTable) 'Clean up the old structure we no longer need.
