@@ -2,10 +2,11 @@
 # Builds every project of the repository; "./build.sh test" then runs all the tests under Mono.
 set -euo pipefail
 cd "$(dirname "$0")"
+# The Tap clock stand-in (native; cyroRex copies it beside cyroRex.exe, whose config maps to it).
+mkdir -p stubs/TapClock/bin
+gcc -shared -fPIC -O2 -o stubs/TapClock/bin/libTapClock.so stubs/TapClock/TapClock.c
 dotnet build TapManager.sln -nologo -v quiet
-# Stand-ins beside cyroRex.exe: the Tap clock (native, mapped by cyroRex.exe.config) and the updater.
-mkdir -p 001_cyroRex/src/bin/Debug/net48
-gcc -shared -fPIC -O2 -o 001_cyroRex/src/bin/Debug/net48/libTapClock.so stubs/TapClock/TapClock.c
+# The updater stand-in, built beside cyroRex.exe.
 dotnet build stubs/Updater/Updater.vbproj -nologo -v quiet
 if [ "${1:-}" = "test" ]; then
     runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)

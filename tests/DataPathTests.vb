@@ -21,6 +21,7 @@ Public Class DataPathTests
     ''' </summary>
     Private Function OpenDataPath() As DataPath
         Dim dp As New DataPath()
+        cyroRexMod.tpDataPath.Drive = "" ' the setter looks up the program's own DataPath's drive
         Try
             dp.DataFolder = folder
         Catch ex As Exception When TypeOf ex Is DllNotFoundException OrElse TypeOf ex Is EntryPointNotFoundException
