@@ -20,11 +20,11 @@ mkdir -p "$run/data" "$run/db"
 
 # The SQL Server stand-in on a free port; schema and example are loaded into a new database only.
 port=$(python3 -c 'import socket; s = socket.socket(); s.bind(("127.0.0.1", 0)); print(s.getsockname()[1])')
-if [ ! -e "$run/db/tpData.db" ]; then
-    mono "$sql" --data "$run/db" --database tpData --script database/tpData.sql
-    mono "$sql" --data "$run/db" --database tpData --script database/example.sql
+if [ ! -e "$run/db/tpData.sqlite" ]; then
+    mono "$sql" --script "$run/db" tpData database/tpData.sql
+    mono "$sql" --script "$run/db" tpData database/example.sql
 fi
-mono "$sql" --data "$run/db" --port "$port" &
+mono "$sql" "$port" "$run/db" &
 sqlpid=$!
 trap 'kill $sqlpid 2>/dev/null' EXIT
 for _ in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/$port) 2>/dev/null && break; sleep 0.2; done

@@ -302,7 +302,7 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
 
         ' All watched and temp files live in this Tap folder, so it must exist before the watchers
         ' are pointed at it.
-        Dim tempDir As String = tpDataPath.DataFolder & "Tap\"
+        Dim tempDir As String = (tpDataPath.DataFolder & "Tap\").Replace("\"c, IO.Path.DirectorySeparatorChar)
         If Not IO.Directory.Exists(tempDir) Then
             IO.Directory.CreateDirectory(tempDir)
         End If
@@ -315,6 +315,7 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
         Me.fswStartProgress.Filter = "StartProgress-" & Environment.MachineName & ".tmp"
         Me.fswCollectedMessage.Path = tempDir
         Me.fswCollectedMessage.Filter = "transcount-" & Environment.MachineName & ".txt"
+        For Each w As IO.FileSystemWatcher In {fswProperties, fswStartProgress, fswCollectedMessage} : w.EnableRaisingEvents = False : w.EnableRaisingEvents = True : Next ' Mono starts a watcher enabled before its Path only when re-enabled
 
         Call tpCreateTapMgrTempFile("Running")
 
