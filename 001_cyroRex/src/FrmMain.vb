@@ -105,6 +105,7 @@ Public Class FrmMain
         InitializeComponent()
 
         ' Fügen Sie Initialisierungen nach dem InitializeComponent()-Aufruf hinzu.
+        cmsMenu.Items.Remove(cmsTestMode) : cmsMenu.Items.Add(cmsTestMode) ' Mono takes a shortcut (Alt+F10) only from an item added with it
 
     End Sub
 
