@@ -105,6 +105,7 @@ Public Class FrmMain
         InitializeComponent()
 
         ' Fügen Sie Initialisierungen nach dem InitializeComponent()-Aufruf hinzu.
+        cmsMenu.Items.Remove(cmsTestMode) : cmsMenu.Items.Add(cmsTestMode) ' Mono takes a shortcut (Alt+F10) only from an item added with it
 
     End Sub
 
@@ -302,7 +303,7 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
 
         ' All watched and temp files live in this Tap folder, so it must exist before the watchers
         ' are pointed at it.
-        Dim tempDir As String = tpDataPath.DataFolder & "Tap\"
+        Dim tempDir As String = (tpDataPath.DataFolder & "Tap\").Replace("\"c, IO.Path.DirectorySeparatorChar)
         If Not IO.Directory.Exists(tempDir) Then
             IO.Directory.CreateDirectory(tempDir)
         End If
@@ -315,6 +316,7 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
         Me.fswStartProgress.Filter = "StartProgress-" & Environment.MachineName & ".tmp"
         Me.fswCollectedMessage.Path = tempDir
         Me.fswCollectedMessage.Filter = "transcount-" & Environment.MachineName & ".txt"
+        For Each w As IO.FileSystemWatcher In {fswProperties, fswStartProgress, fswCollectedMessage} : w.EnableRaisingEvents = False : w.EnableRaisingEvents = True : Next ' Mono starts a watcher enabled before its Path only when re-enabled
 
         Call tpCreateTapMgrTempFile("Running")
 
@@ -503,7 +505,7 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
                             If SetupDiGetDeviceInterfaceDetail(DeviceInfoTable, InterfaceDataStructure, DetailedDataBuffer, DetailedLength, IntPtr.Zero, IntPtr.Zero) = True Then
                                 Dim pdevicePathIntPtr As IntPtr
                                 ' DevicePath starts right after the 4-byte cbSize field.
-                                pdevicePathIntPtr = New IntPtr(DetailedDataBuffer.ToInt32() + 4) 'The path string starts at DetailedDataBuffer + 4 bytes
+                                pdevicePathIntPtr = New IntPtr(DetailedDataBuffer.ToInt64() + 4) 'The path string starts at DetailedDataBuffer + 4 bytes
 
                                 DevicePath = Marshal.PtrToStringUni(pdevicePathIntPtr) 'Now the devicePathStringBuilder contains something like "\\?\usb#vid_04d8&pid_000a#9&2764b1ee&0&3#{a5dcbf10-6530-11d2-901f-00c04fb951ed}" 'Save the device path string, which is needed when you later try and open the entry point to talk to the USB device.
                                 SetupDiDestroyDeviceInfoList(DeviceInfoTable) 'Clean up the old structure we no longer need.
