@@ -14,27 +14,27 @@ Public Class DataPathTests
         Directory.Delete(folder, True)
     End Sub
 
-    ''' <summary>
-    ''' The DataFolder setter keeps the folder, looks up its network name and then makes the
-    ''' subfolders. The look-up needs mpr.dll, which exists here only once issue E maps it, so the
-    ''' subfolders are set here as the setter sets them.
-    ''' </summary>
     Private Function OpenDataPath() As DataPath
+        ' The setter looks up the network name of the program's own DataPath's drive.
+        cyroRexMod.tpDataPath.Drive = ""
         Dim dp As New DataPath()
-        cyroRexMod.tpDataPath.Drive = "" ' the setter looks up the program's own DataPath's drive
-        Try
-            dp.DataFolder = folder
-        Catch ex As Exception When TypeOf ex Is DllNotFoundException OrElse TypeOf ex Is EntryPointNotFoundException
-        End Try
-        dp.TmpPath = Path.Combine(folder, "tmp")
-        dp.ExtremeArchivePath = Path.Combine(folder, "Extreme Blue", "Archive")
-        dp.VetroArchivePath = Path.Combine(folder, "Vetro", "Archive")
-        dp.USBExportPath = Path.Combine(folder, "USB Export File")
-        dp.USBImportPath = Path.Combine(folder, "Import Files")
-        dp.OrphanPath = Path.Combine(folder, "Orphans")
-        dp.HolidayListFile = Path.Combine(dp.TmpPath, "HolidaysNew.csv")
+        dp.DataFolder = folder
         Return dp
     End Function
+
+    ''' <summary>
+    ''' The program appends "Tap" straight to DataFolder: the folder chosen in the data-folder
+    ''' dialog (no separator) must end in one, as the registry's value (with one) does.
+    ''' </summary>
+    <Theory>
+    <InlineData("")>
+    <InlineData("\")>
+    Public Sub DataFolderEndsInOneSeparator(ending As String)
+        cyroRexMod.tpDataPath.Drive = ""
+        Dim dp As New DataPath()
+        dp.DataFolder = folder & ending
+        Assert.Equal(folder & "\", dp.DataFolder)
+    End Sub
 
     <Fact>
     Public Sub ConfigurationIsWrittenAndReadBack()

@@ -43,7 +43,8 @@ Public Class DataPath
             Return _dataFolder
         End Get
         Set(value As String)
-            If value <> "" AndAlso Not value.EndsWith("\") Then value &= "\" ' Ends in a separator, as the registry's value does: callers append "Tap" directly.
+            ' Ends in a separator, as the registry's value does: callers append "Tap" directly.
+            If value <> "" AndAlso Not value.EndsWith("\") Then value &= "\"
             _dataFolder = value
 
             ' Backslashes are stripped from the root: "C:\Data\TP" gives "C:", while

@@ -105,7 +105,9 @@ Public Class FrmMain
         InitializeComponent()
 
         ' Fügen Sie Initialisierungen nach dem InitializeComponent()-Aufruf hinzu.
-        cmsMenu.Items.Remove(cmsTestMode) : cmsMenu.Items.Add(cmsTestMode) ' Mono takes a shortcut (Alt+F10) only from an item added with it
+        ' Mono takes a shortcut (Alt+F10) only from an item added with it.
+        cmsMenu.Items.Remove(cmsTestMode)
+        cmsMenu.Items.Add(cmsTestMode)
 
     End Sub
 
@@ -316,7 +318,11 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
         Me.fswStartProgress.Filter = "StartProgress-" & Environment.MachineName & ".tmp"
         Me.fswCollectedMessage.Path = tempDir
         Me.fswCollectedMessage.Filter = "transcount-" & Environment.MachineName & ".txt"
-        For Each w As IO.FileSystemWatcher In {fswProperties, fswStartProgress, fswCollectedMessage} : w.EnableRaisingEvents = False : w.EnableRaisingEvents = True : Next ' Mono starts a watcher enabled before its Path only when re-enabled
+        ' Mono starts a watcher that was enabled before its Path was set only when it is re-enabled.
+        For Each w As IO.FileSystemWatcher In {fswProperties, fswStartProgress, fswCollectedMessage}
+            w.EnableRaisingEvents = False
+            w.EnableRaisingEvents = True
+        Next
 
         Call tpCreateTapMgrTempFile("Running")
 
