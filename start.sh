@@ -1,11 +1,14 @@
 #!/usr/bin/env bash
 # Starts Tap Manager (cyroRex.exe) under Mono with the stand-ins of stubs/: builds what is missing,
-# starts the SQL Server stand-in on 127.0.0.1 (schema plus a small example), lays out an example
-# data folder (tpConfiguration.xml) and an example Tap clock, then runs the program, under
-# xvfb-run when there is no display. What it makes stays in ./run (or $TAPMGR_RUN):
-#   run/data        the data folder to choose when the program asks for one
+# starts the SQL Server stand-in on 127.0.0.1 (schema plus a small example) and lays out an example
+# Tap clock, then runs the program, under xvfb-run when there is no display. The program asks for
+# its data folder, then for its licence number: the licence check stays in force, and the
+# registration dialog keeps OK disabled for every number that is no valid licence; Cancel ends
+# the program. What it makes stays in ./run (or $TAPMGR_RUN):
+#   run/data        an empty folder to choose when the program asks for its data folder
 #   run/clock.state the example clock (stubs/TapClock/TapClock.c describes the format)
 #   run/db          the stand-in's databases
+#   run/cyroRex     a copy of the Mono runtime under the program's name (see the end)
 #   ./start.sh              starts with the example clock attached
 #   ./start.sh --no-clock   starts with no clock attached
 set -euo pipefail
@@ -29,26 +32,6 @@ sqlpid=$!
 trap 'kill $sqlpid 2>/dev/null' EXIT
 for _ in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/$port) 2>/dev/null && break; sleep 0.2; done
 
-# tpConfiguration.xml as DataPath.WriteConfigurationFile writes it. The licence number is no
-# valid key: with this file present the program reads none at start.
-d="$run/data"
-cat > "$d/tpConfiguration.xml" <<EOF
-<?xml version="1.0" encoding="utf-8" standalone="yes"?>
-<configuration>
-  <LicenseNumber>EXAMPLE-0000</LicenseNumber>
-  <dbConnectionString>Server=127.0.0.1,$port;Initial Catalog=tpData;User ID=tap;Password=tap</dbConnectionString>
-  <TmpPath>$d/tmp</TmpPath>
-  <USBExportPath>$d/USB Export File</USBExportPath>
-  <USBImportPath>$d/Import Files</USBImportPath>
-  <OrphanPath>$d/Orphans</OrphanPath>
-  <VetroArchivePath>$d/Vetro/Archive</VetroArchivePath>
-  <ExtremeArchivePath>$d/Extreme Blue/Archive</ExtremeArchivePath>
-  <HolidayListFile>$d/tmp/HolidaysNew.csv</HolidayListFile>
-  <AssignedLocation></AssignedLocation>
-  <ServiceDebug></ServiceDebug>
-</configuration>
-EOF
-
 # The example clock: a few punches of the example employees yesterday, none collected yet.
 if [ ! -e "$run/clock.state" ]; then
     day=$(date -d yesterday +%Y-%m-%d)
@@ -71,6 +54,10 @@ EOF
 fi
 if [ "${1:-}" = "--no-clock" ]; then unset TAPCLOCK_STATE; else export TAPCLOCK_STATE="$run/clock.state"; fi
 
+# MONO_IOMAP lets the program's backslash paths work. The program refuses a second start when
+# another process bears its name; Mono names every other process after its executable file, so
+# the program runs through a copy of the runtime named cyroRex.
 export MONO_IOMAP=all
+[ -e "$run/cyroRex" ] || cp "$(readlink -f "$(command -v mono)")" "$run/cyroRex"
 cd "$bin"
-if [ -n "${DISPLAY:-}" ]; then mono cyroRex.exe; else xvfb-run -a mono cyroRex.exe; fi
+if [ -n "${DISPLAY:-}" ]; then "$run/cyroRex" cyroRex.exe; else xvfb-run -a "$run/cyroRex" cyroRex.exe; fi
