@@ -1527,6 +1527,8 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
 
         Dim dialog As New DiaTestScreen
         dialog.ShowDialog()
+        ' Mono hands the keyboard to no window when a dialog closes: Alt+F10 reaches this form again once it has the focus.
+        Me.Focus()
 
     End Sub
 
