@@ -59,6 +59,8 @@ Public Class DataPath
             Dim unc As New String(" "c, 260)
             Dim size As Integer = 260
             hresult = WNetGetConnection(tpDataPath.Drive, unc, size)
+            Dim nullPos As Integer = unc.IndexOf(ChrW(0))
+            If nullPos >= 0 Then unc = unc.Substring(0, nullPos)
             unc = Trim(unc)
 
             _unc = tpTrimWhiteSpace(unc)
@@ -435,19 +437,20 @@ Public Class DataPath
         Try
             GrantAccess(newFile)
             Dim serverConnectionString As String = "Server=" & SQLServerName & "; Integrated Security=SSPI"
-            Dim dbConnection As New SqlConnection(serverConnectionString)
-            ' Passing parameters keeps the name and path out of the SQL text. Only the data file
-            ' is attached.
-            Dim queryString As String = "EXEC sp_attach_db @dbname, @filename1"
-            dbConnection.Open()
-            Dim dbCmd As New SqlCommand(queryString, dbConnection)
-            dbCmd.Parameters.AddWithValue("@dbname", dbInstanceName)
-            dbCmd.Parameters.AddWithValue("@filename1", newFile)
-            dbCmd.ExecuteNonQuery()
+            Using dbConnection As New SqlConnection(serverConnectionString)
+                ' Passing parameters keeps the name and path out of the SQL text. Only the data file
+                ' is attached.
+                Dim queryString As String = "EXEC sp_attach_db @dbname, @filename1"
+                dbConnection.Open()
+                Dim dbCmd As New SqlCommand(queryString, dbConnection)
+                dbCmd.Parameters.AddWithValue("@dbname", dbInstanceName)
+                dbCmd.Parameters.AddWithValue("@filename1", newFile)
+                dbCmd.ExecuteNonQuery()
 
-            dbCmd = Nothing
-            dbConnection.Close()
-            Return True
+                dbCmd = Nothing
+                dbConnection.Close()
+                Return True
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message, vbCritical)
             Return False
@@ -501,7 +504,7 @@ Public Class DataPath
         Try
             Dim dt As System.Data.DataTable = System.Data.Sql.SqlDataSourceEnumerator.Instance.GetDataSources
             For Each row As System.Data.DataRow In dt.Rows
-                If row("InstanceName") = "ZALVAREX_SERVER" Then
+                If Not IsDBNull(row("InstanceName")) AndAlso row("InstanceName") = "ZALVAREX_SERVER" Then
                     servers.Add(row("ServerName") & "\" & row("InstanceName"))
                 End If
             Next
@@ -547,23 +550,25 @@ Public Class DataPath
         Dim databaseList As New List(Of String)
 
         Try
-            Dim conn As New SqlConnection("Server=" & SQLServerName & ";initial catalog=master;integrated security=SSPI;persist security info=False")
-            Dim dbcmd As New SqlCommand("", conn)
-            ' Only names containing "tpData.mdf" are kept. Any failure, including an unreachable
-            ' server, shows a message and returns the list collected so far, possibly empty.
-            dbcmd.CommandText = "SELECT [name]    FROM    sys. databases"
-            conn.Open()
-            Dim reader As SqlDataReader = dbcmd.ExecuteReader()
-            While reader.Read()
-                If reader.GetString(0).Contains("tpData.mdf") Then
-                    databaseList.Add(reader.GetString(0))
-                End If
+            Using conn As New SqlConnection("Server=" & SQLServerName & ";initial catalog=master;integrated security=SSPI;persist security info=False")
+                Dim dbcmd As New SqlCommand("", conn)
+                ' Only names containing "tpData.mdf" are kept. Any failure, including an unreachable
+                ' server, shows a message and returns the list collected so far, possibly empty.
+                dbcmd.CommandText = "SELECT [name]    FROM    sys. databases"
+                conn.Open()
+                Using reader As SqlDataReader = dbcmd.ExecuteReader()
+                    While reader.Read()
+                        If reader.GetString(0).Contains("tpData.mdf") Then
+                            databaseList.Add(reader.GetString(0))
+                        End If
 
-            End While
-            reader.Dispose()
-            dbcmd.Dispose()
-            conn.Dispose()
-            Return databaseList
+                    End While
+                    reader.Dispose()
+                End Using
+                dbcmd.Dispose()
+                conn.Dispose()
+                Return databaseList
+            End Using
         Catch
             MsgBox("Error connecting to " & SQLServerName, vbInformation)
             Return databaseList
@@ -604,43 +609,44 @@ Public Class DataPath
     Public Function CreateDatabase(ByVal dbInstanceName As String, ByVal dbPath As String) As Boolean
         Try
 
-            Dim dbConnection As New SqlConnection("Server=" & SQLServerName & ";initial catalog=master;integrated security=SSPI;persist security info=False")
+            Using dbConnection As New SqlConnection("Server=" & SQLServerName & ";initial catalog=master;integrated security=SSPI;persist security info=False")
 
-            dbConnection.Open()
+                dbConnection.Open()
 
-            ' Placeholders: XXXXX is the database name, YYYYY the data file path and ZZZZZ the log
-            ' file in the same folder. For example, dbPath "D:\TP\tpData.mdf" gives the log
-            ' "D:\TP\tpData_log.ldf".
-            Dim fullPath As String = System.IO.Path.Combine(ScriptFilePath, "CreateDBScript1.sql")
-            Dim scriptText As String = File.ReadAllText(fullPath)
-            scriptText = scriptText.Replace("XXXXX", dbInstanceName)
-            scriptText = scriptText.Replace("YYYYY", dbPath)
+                ' Placeholders: XXXXX is the database name, YYYYY the data file path and ZZZZZ the log
+                ' file in the same folder. For example, dbPath "D:\TP\tpData.mdf" gives the log
+                ' "D:\TP\tpData_log.ldf".
+                Dim fullPath As String = System.IO.Path.Combine(ScriptFilePath, "CreateDBScript1.sql")
+                Dim scriptText As String = File.ReadAllText(fullPath)
+                scriptText = scriptText.Replace("XXXXX", dbInstanceName)
+                scriptText = scriptText.Replace("YYYYY", dbPath)
 
-            Dim logfile As String = IO.Path.GetDirectoryName(dbPath)
-            logfile = Path.Combine(logfile, "tpData_log.ldf")
-            scriptText = scriptText.Replace("ZZZZZ", logfile)
+                Dim logfile As String = IO.Path.GetDirectoryName(dbPath)
+                logfile = Path.Combine(logfile, "tpData_log.ldf")
+                scriptText = scriptText.Replace("ZZZZZ", logfile)
 
 
-            ' Each script runs as one batch. ExecuteNonQuery does not split on GO, so a script
-            ' containing GO lines fails.
-            Dim dbCmd As New SqlCommand(scriptText, dbConnection)
+                ' Each script runs as one batch. ExecuteNonQuery does not split on GO, so a script
+                ' containing GO lines fails.
+                Dim dbCmd As New SqlCommand(scriptText, dbConnection)
 
-            dbCmd.ExecuteNonQuery()
+                dbCmd.ExecuteNonQuery()
 
-            ' The second script runs only after the first succeeded, on the same open connection.
-            fullPath = System.IO.Path.Combine(ScriptFilePath, "CreateDBScript2.sql")
-            scriptText = File.ReadAllText(fullPath)
-            scriptText = scriptText.Replace("XXXXX", dbInstanceName)
+                ' The second script runs only after the first succeeded, on the same open connection.
+                fullPath = System.IO.Path.Combine(ScriptFilePath, "CreateDBScript2.sql")
+                scriptText = File.ReadAllText(fullPath)
+                scriptText = scriptText.Replace("XXXXX", dbInstanceName)
 
-            Dim dbCmd2 As New SqlCommand(scriptText, dbConnection)
+                Dim dbCmd2 As New SqlCommand(scriptText, dbConnection)
 
-            dbCmd2.ExecuteNonQuery()
+                dbCmd2.ExecuteNonQuery()
 
-            dbCmd2 = Nothing
-            dbCmd = Nothing
-            dbConnection.Close()
-            dbConnection.Dispose()
-            Return True
+                dbCmd2 = Nothing
+                dbCmd = Nothing
+                dbConnection.Close()
+                dbConnection.Dispose()
+                Return True
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
             Return False
@@ -651,21 +657,22 @@ Public Class DataPath
         Try
             ' The connection opens on master, so the script itself must address the target
             ' database through the XXXXX name.
-            Dim dbConnection As New SqlConnection("Server=" & SQLServerName & ";initial catalog=master;integrated security=SSPI;persist security info=False")
+            Using dbConnection As New SqlConnection("Server=" & SQLServerName & ";initial catalog=master;integrated security=SSPI;persist security info=False")
 
-            dbConnection.Open()
+                dbConnection.Open()
 
-            Dim scriptText As String = File.ReadAllText(script)
+                Dim scriptText As String = File.ReadAllText(script)
 
-            scriptText = scriptText.Replace("XXXXX", DBInstance)
-            Dim dbCmd As New SqlCommand(scriptText, dbConnection)
+                scriptText = scriptText.Replace("XXXXX", DBInstance)
+                Dim dbCmd As New SqlCommand(scriptText, dbConnection)
 
-            dbCmd.ExecuteNonQuery()
+                dbCmd.ExecuteNonQuery()
 
-            dbCmd = Nothing
-            dbConnection.Close()
-            dbConnection.Dispose()
-            Return True
+                dbCmd = Nothing
+                dbConnection.Close()
+                dbConnection.Dispose()
+                Return True
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
             Return False
@@ -674,21 +681,22 @@ Public Class DataPath
 
     Public Function InsertData(script As String, DBInstance As String) As Boolean
         Try
-            Dim dbConnection As New SqlConnection("Server=" & SQLServerName & ";initial catalog=master;integrated security=SSPI;persist security info=False")
+            Using dbConnection As New SqlConnection("Server=" & SQLServerName & ";initial catalog=master;integrated security=SSPI;persist security info=False")
 
-            dbConnection.Open()
+                dbConnection.Open()
 
-            Dim scriptText As String = File.ReadAllText(script)
+                Dim scriptText As String = File.ReadAllText(script)
 
-            scriptText = scriptText.Replace("XXXXX", DBInstance)
-            Dim dbCmd As New SqlCommand(scriptText, dbConnection)
+                scriptText = scriptText.Replace("XXXXX", DBInstance)
+                Dim dbCmd As New SqlCommand(scriptText, dbConnection)
 
-            dbCmd.ExecuteNonQuery()
+                dbCmd.ExecuteNonQuery()
 
-            dbCmd = Nothing
-            dbConnection.Close()
-            dbConnection.Dispose()
-            Return True
+                dbCmd = Nothing
+                dbConnection.Close()
+                dbConnection.Dispose()
+                Return True
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
             Return False
