@@ -12,6 +12,7 @@ Public Class DiaNewLocation
     End Sub
     Private Sub btnOk_Click(sender As Object, e As EventArgs) Handles btnOk.Click
         ' An empty active location list leaves SelectedValue as Nothing.
+        If cboxLocation.SelectedValue Is Nothing Then Exit Sub
         tpidxLocation2 = cboxLocation.SelectedValue
         Dim tpDataSetTableAdapter As New cyroRex.tpDataSetTableAdapters.ppLocationTableAdapter
         ' Only idxLocation2 is written to the registry; idxLocation is derived from it here.
