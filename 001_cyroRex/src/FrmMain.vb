@@ -592,7 +592,7 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
                                     x = x.Substring(2, 6)
 
                                     ' Only a numeric, nonzero serial is accepted. Any other reply
-                                    ' leaves Get_SN_F set.
+                                    ' leaves Get_SN_F set, and so does a failed lookup below.
                                     If IsNumeric(x) Then
                                         If Convert.ToInt32(x) <> 0 Then
                                             cyroRexClock.SerialNumber = x
@@ -609,10 +609,10 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
                                                     Dim clockIdx As Double = tappClocks.GetIdxClockBySNPN("2880", .SerialNumber)
                                                     If clockIdx <= 0 Then NewClock_F = True
                                                     cyroRexClock.Idx = clockIdx
+                                                    CmdStatus.Get_SN_F = False
                                                 Catch ex As Exception
                                                 End Try
                                             End With
-                                            CmdStatus.Get_SN_F = False
                                         End If
                                     End If
 
@@ -1213,8 +1213,8 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
             S = Trim_CRLF(S) 'Remove any trailing 0Dh and 0Ah 'Maybe not needed since this is coming from me directly...
             Dim Result As Double = tpTrans.CreateFromTapString(S, cyroRexClock.Idx, cyroRexClock.IdxJobsite, tpidxLocation)
             ' A result of -1 counts as an orphan and 0 as a duplicate. Only a positive result is
-            ' added to the data table and saved. Errors are swallowed here, so the worker goes on
-            ' to the next line.
+            ' added to the data table and saved. Errors are swallowed here and False is returned,
+            ' so the worker keeps the line and goes on to the next one.
             Select Case Result 'examine result of CreateFromTapString
                 Case -1
                     Sum_Orphan_Count += 1
@@ -1231,6 +1231,7 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
                 'Temporary way to recalculate employees day when loading from clock.  08/09/2013 speed issue temporary workaround.
                 CalcData.tpCalcEmployeeTrans(Result, 0)
             End If
+            tpImportTapTrans = True
         Catch eError As Exception
         End Try
 
@@ -1354,9 +1355,18 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
 
     Private Sub BackgroundProcessTransactions_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundProcessTransactions.DoWork
 
-        For Each FileRecord As String In filerecords
-            tpImportTapTrans(FileRecord)
-        Next
+        Dim TheFileName As String = tpDataPath.DataFolder & "Tap\TapTrans-" & Environment.MachineName & ".txt"
+        ' Lines appended by the reader thread while the import runs are read back and imported
+        ' too. Lines that could not be imported are kept in the file.
+        Dim FailedRecords As New System.Collections.Generic.List(Of String)
+        Dim ImportedCount As Integer = 0
+        Do
+            For i As Integer = ImportedCount To filerecords.Length - 1
+                If Not tpImportTapTrans(filerecords(i)) Then FailedRecords.Add(filerecords(i))
+            Next
+            ImportedCount = filerecords.Length
+            filerecords = IO.File.ReadAllLines(TheFileName)
+        Loop While filerecords.Length > ImportedCount
 
         ' The counts are written as valid,duplicate,orphan, and fswCollectedMessage_Changed reads
         ' them in that order. They are totals since the last attach, because tmrStartup_Tick
@@ -1365,9 +1375,12 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
         Dim TheTransCount As String = Sum_Valid_Count.ToString & "," & Sum_Duplicate_Count & "," & Sum_Orphan_Count
         IO.File.WriteAllText(TheCollectedFileName, TheTransCount)
 
-        Dim TheFileName As String = tpDataPath.DataFolder & "Tap\TapTrans-" & Environment.MachineName & ".txt"
         ' Deleting the file fires fswProperties_Deleted, which hides the progress spinner.
-        IO.File.Delete(TheFileName)
+        If FailedRecords.Count = 0 Then
+            IO.File.Delete(TheFileName)
+        Else
+            IO.File.WriteAllLines(TheFileName, FailedRecords.ToArray())
+        End If
 
     End Sub
 
@@ -1414,6 +1427,7 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
                 Me.tmrResetDisplay.Interval = 1000
                 Me.tmrResetDisplay.Enabled = True
                 If iType = 1 Then Me.PicIN.Visible = True
+                If iType = 0 Then Me.PicOUT.Visible = True
             End If
         Else
             bDisplayError = True
