@@ -19,6 +19,7 @@ Public Class TapClockTests
     <InlineData("20160315", "2016-03-15")>
     <InlineData(" 2019-07-04 10:30 ", "2019-07-04 10:30")>
     <InlineData("????????????????", "2016-01-01")>
+    <InlineData("0", "2016-01-01")>
     Public Sub ManufactureDateBecomesADashedDate(sent As String, expected As String)
         Dim clock As New TapClockClass()
         clock.MfgDate = sent
@@ -29,6 +30,7 @@ Public Class TapClockTests
     <InlineData("0105 ", "01.05")>
     <InlineData("1.20", "1.20")>
     <InlineData("?????", "0.00")>
+    <InlineData("5", "0.00")>
     Public Sub FirmwareGetsItsDot(sent As String, expected As String)
         Dim clock As New TapClockClass()
         clock.FirmwareVersion = sent

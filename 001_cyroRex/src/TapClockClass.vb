@@ -126,7 +126,7 @@ Public Class TapClockClass
         Set(ByVal value As String)
             _mfgDate = value.Trim
             If Not _mfgDate.Contains("-") Then                     '2016 - 00 - 00
-                If IsNumeric(_mfgDate) Then
+                If IsNumeric(_mfgDate) AndAlso _mfgDate.Length >= 6 Then
                     ' A numeric value of at least six digits is split as yyyyMMdd, so "20160315"
                     ' becomes "2016-03-15". Values already containing a dash are kept as they are.
                     Dim a As String = _mfgDate.Substring(0, 4) & "-" & _mfgDate.Substring(4, 2) & "-" & _mfgDate.Substring(6)
@@ -145,7 +145,7 @@ Public Class TapClockClass
         Set(ByVal value As String)
             _firmwareVersion = value.Trim
             If Not _firmwareVersion.Contains(".") Then                               'configure to 0.00
-                If IsNumeric(_firmwareVersion) Then
+                If IsNumeric(_firmwareVersion) AndAlso _firmwareVersion.Length >= 2 Then
                     ' A numeric value of at least two digits gets a dot after its first two, so
                     ' "1234" becomes "12.34".
                     _firmwareVersion = _firmwareVersion.Substring(0, 2) & "." & _firmwareVersion.Substring(2)
@@ -163,12 +163,15 @@ Public Class TapClockClass
         Set(ByVal value As String)
             _lastImportDate = value.Trim
             If Not _lastImportDate.Contains("-") Then       'format is  toString("yyyyMMddhhmmss")
-                If IsNumeric(_lastImportDate) Then
-                    ' Eight digits give a date only. Longer values add the time, so "201603151425"
-                    ' becomes "2016-03-15 14:25".
+                If IsNumeric(_lastImportDate) AndAlso _lastImportDate.Length >= 8 Then
+                    ' Eight digits give a date only. Twelve or more add the time, so "201603151425"
+                    ' becomes "2016-03-15 14:25", and fourteen add the seconds.
                     Dim a As String = _lastImportDate.Substring(0, 4) & "-" & _lastImportDate.Substring(4, 2) & "-" & _lastImportDate.Substring(6, 2)
-                    If _lastImportDate.Length > 8 Then
-                        a = a & " " & _lastImportDate.Substring(8, 2) & ":" & _lastImportDate.Substring(10)
+                    If _lastImportDate.Length >= 12 Then
+                        a = a & " " & _lastImportDate.Substring(8, 2) & ":" & _lastImportDate.Substring(10, 2)
+                        If _lastImportDate.Length >= 14 Then
+                            a = a & ":" & _lastImportDate.Substring(12, 2)
+                        End If
                     End If
 
                     _lastImportDate = a
