@@ -373,7 +373,7 @@ Public Enum USBCommands
 
         Try
             If System.IO.Directory.Exists(atS & "\" & "Tap") = False Then
-                Return True
+                Return False
             End If
 
 
