@@ -27,7 +27,7 @@ Public Class diaRegistration
         SetValidStatus()
 
         If Me.txtSN4.Text.Length = 4 And Me.txtSN4.SelectedText.Length <> 4 Then
-            Me.txtSN4.Focus()
+            Me.btnOK.Focus()
         End If
 
     End Sub
