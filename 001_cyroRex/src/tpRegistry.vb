@@ -29,10 +29,11 @@ Module tpRegistry
                         ' under it. "Software\A\B\" splits into Software, A, B and a trailing
                         ' empty segment that is skipped.
                         If strReg <> "Software" Then
+                            RegistryKey.Close()
                             RegistryKey = Registry.CurrentUser.OpenSubKey(strReg, True)
                             If RegistryKey Is Nothing Then
                                 RegistryKey = Registry.CurrentUser.OpenSubKey(OldReg, True)
-                                RegistryKey.CreateSubKey(Reg(I))
+                                RegistryKey.CreateSubKey(Reg(I)).Close()
                             End If
                         End If
                         OldReg = strReg
@@ -52,7 +53,10 @@ Module tpRegistry
                         ' leaves RegistryKey as Nothing, and the Close below then throws, which
                         ' the Catch turns into False. Any RegType other than these two returns
                         ' False.
-                        If strReg <> "SYSTEM" Then RegistryKey = Registry.LocalMachine.OpenSubKey(strReg, True)
+                        If strReg <> "SYSTEM" Then
+                            If RegistryKey IsNot Nothing Then RegistryKey.Close()
+                            RegistryKey = Registry.LocalMachine.OpenSubKey(strReg, True)
+                        End If
                         OldReg = strReg
                         strReg = strReg & "\"
                     End If
@@ -88,9 +92,9 @@ Module tpRegistry
             Try
 
                 Dim regkey As Microsoft.Win32.RegistryKey
-                ' Opening HKLM for writing can fail without elevated rights. The exception is
-                ' shown and the function returns Nothing.
-                regkey = Registry.LocalMachine.OpenSubKey(RegPath, True)  'Open a subkey as writeable:		True/False
+                ' The key is opened read-only. Any exception is shown and the function returns
+                ' Nothing.
+                regkey = Registry.LocalMachine.OpenSubKey(RegPath, False)  'Open a subkey as writeable:		True/False
                 If Not regkey Is Nothing Then
                     Dim strReturn As String = regkey.GetValue(RegEntry, "")
                     Try
@@ -279,6 +283,7 @@ Module tpRegistry
         If listDataPath(8) = NewPath Then listDataPath(8) = ""
         If listDataPath(9) = NewPath Then listDataPath(9) = ""
         UpdateDataPathRegistry(listDataPath)
+        Return True
     End Function
     Public Sub UpdateDataPathRegistry(ByVal dp As List(Of String))
         Dim regkey As Microsoft.Win32.RegistryKey
