@@ -28,8 +28,9 @@ Module tpUtilityMod
         Dim name As AssemblyName = asm.GetName
 
         tpAppPath.AppName = name.Name
-        tpAppPath.AppVersion = name.Version.Major & "." & name.Version.Minor & name.Version.Revision & "  Build: " & name.Version.Build
+        tpAppPath.AppVersion = name.Version.Major & "." & name.Version.Minor & "." & name.Version.Revision & "  Build: " & name.Version.Build
         tpAppPath.Root = Path.GetDirectoryName(asm.Location)
+        tpGetAppPath = True
 
     End Function
     Public Structure tpAppPath_Rec
@@ -70,7 +71,8 @@ Module tpUtilityMod
     Public Function TPGenPrimaryKey() As Long
         Static Index As Integer
         Index = Index + 1
-        TPGenPrimaryKey = CLng(Val(Format(Now, "yyMMddhhmmss") & Now.Millisecond.ToString.PadLeft(3, "0"c)) + Index)
+        Dim t As Date = Now
+        TPGenPrimaryKey = CLng(Val(Format(t, "yyMMddHHmmss") & t.Millisecond.ToString.PadLeft(3, "0"c)) + Index)
     End Function
 
     ''' <summary>
@@ -79,7 +81,7 @@ Module tpUtilityMod
     ''' </summary>
     Public Function FormatROMID(ByVal ROM() As Short, ByVal EncapOpen As String, ByVal EnCapClose As String, ByVal Reverse As Boolean) As String
         Dim i As Integer
-        FormatROMID = EncapOpen
+        FormatROMID = ""
         If Reverse = True Then
             For i = 7 To 0 Step -1
                 FormatROMID = FormatROMID & EncapOpen
