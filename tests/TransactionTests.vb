@@ -64,6 +64,7 @@ Public Class TransactionTests
     <Theory>
     <InlineData(1, "07:57", 0, 0)>
     <InlineData(1, "07:50", 1, 10)>
+    <InlineData(1, "07:00", 1, 60)>
     <InlineData(1, "06:30", 5, 0)>
     <InlineData(1, "08:03", 0, 0)>
     <InlineData(1, "08:20", 2, -20)>
@@ -157,6 +158,18 @@ Public Class TransactionTests
         Assert.Equal(expected, t.CreateFromEmployeeAppData(uid, "North Site", "2880", serial, 0))
         Assert.Equal(expectedClock, t.IdxClock)
         If expected > 0 Then Assert.Equal({1, 12}, {t.IdxJobSite, t.IdxID2})
+    End Sub
+
+    <Fact>
+    Public Sub AnOutPunchFromTheAppIsRoundedUpInTheEmployeesFavor()
+        db.Scalar("UPDATE tblCompany SET RoundingType = 4")
+        Try
+            Dim t As New Transaction(cnn) With {.Status = 0, .TransDate = New DateTime(2026, 3, 12, 17, 3, 0)}
+            Assert.Equal(2, t.CreateFromEmployeeAppData("1002", "North Site", "2880", "012345", 0))
+            Assert.Equal(New DateTime(2026, 3, 12, 17, 15, 0), t.CalcAsTransDate)
+        Finally
+            db.Scalar("UPDATE tblCompany SET RoundingType = 0")
+        End Try
     End Sub
 
 End Class

@@ -966,7 +966,7 @@ Public Class Transaction
                     Snapped = True
                 End If
                 snapDate = snapDate2
-                snapDate = RoundTime(snapDate, CShort(IdxTransType), CShort(roundMinutes), CShort(roundType))
+                snapDate = RoundTime(snapDate, CShort(Status), CShort(roundMinutes), CShort(roundType))
                 Me.CalcAsTransDate = snapDate
 
                 IdxDept = CInt(dr("idxDepartment"))
@@ -1432,6 +1432,7 @@ Public Class Transaction
             End If
         Catch ex As Exception
             Dim errorMessage As String = ex.Message
+            Return dt
         End Try
 
     End Function
@@ -1478,7 +1479,7 @@ Public Class Transaction
                         ' punch at 6:30 falls past the border, and that row is not rated.
                         If myDate.Ticks >= earlyMax.Ticks And myDate.Ticks <= currentShiftPartInTime.Ticks Then
                             'too early within the hour
-                            result = (currentShiftPartInTime - myDate).Minutes
+                            result = CInt(Math.Truncate((currentShiftPartInTime - myDate).TotalMinutes))
                             ontimestatus = 1    'early
                             ' Minutes here is the whole-minute part of the span, so seconds are
                             ' dropped.
@@ -1504,7 +1505,7 @@ Public Class Transaction
                         Dim lateMax As DateTime = currentShiftPartInTime.AddMinutes(60)
                         If myDate.Ticks >= currentShiftPartInTime.Ticks And myDate.Ticks <= lateMax.Ticks Then
                             'too late within the hour
-                            result = (currentShiftPartInTime - myDate).Minutes
+                            result = CInt(Math.Truncate((currentShiftPartInTime - myDate).TotalMinutes))
                             ontimestatus = 2    'late
                             Return result
                         Else
@@ -1540,7 +1541,7 @@ Public Class Transaction
                             'too early within the hour
                             ontimestatus = 3    'early leaving
 
-                            result = (currentShiftPartOutTime - myDate).Minutes
+                            result = CInt(Math.Truncate((currentShiftPartOutTime - myDate).TotalMinutes))
                             Return result
                         Else
                             'too early more than an hour
@@ -1562,7 +1563,7 @@ Public Class Transaction
                         If myDate.Ticks >= currentShiftPartOutTime.Ticks And myDate.Ticks <= lateMax.Ticks Then
                             'too late within the hour
                             ontimestatus = 4    'Late Leaving
-                            result = (currentShiftPartOutTime - myDate).Minutes
+                            result = CInt(Math.Truncate((currentShiftPartOutTime - myDate).TotalMinutes))
                             Return result
                         Else
                             'too late more than an hour
