@@ -13,7 +13,7 @@
 #   ./start.sh --no-clock   starts with no clock attached
 set -euo pipefail
 cd "$(dirname "$0")"
-bin=001_cyroRex/src/bin/Debug/net48
+bin=cyroRex/bin/Debug/net48
 sql=stubs/SqlServerStandIn/bin/Debug/net48/SqlServerStandIn.exe
 run=${TAPMGR_RUN:-$PWD/run}
 for f in "$bin/cyroRex.exe" "$bin/libTapClock.so" "$bin/Check for ZalvaRex Tap Manager 5 Updates.exe" "$sql"; do
