@@ -1358,7 +1358,7 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
         Dim TheFileName As String = tpDataPath.DataFolder & "Tap\TapTrans-" & Environment.MachineName & ".txt"
         ' Lines appended by the reader thread while the import runs are read back and imported
         ' too. Lines that could not be imported are kept in the file.
-        Dim FailedRecords As New System.Collections.Generic.List(Of String)
+        Dim FailedRecords As New List(Of String)
         Dim ImportedCount As Integer = 0
         Do
             For i As Integer = ImportedCount To filerecords.Length - 1
@@ -1379,7 +1379,7 @@ ByRef DeviceInfoData As SP_DEVINFO_DATA, ByVal dwProperty As UInt32, ByRef Prope
         If FailedRecords.Count = 0 Then
             IO.File.Delete(TheFileName)
         Else
-            IO.File.WriteAllLines(TheFileName, FailedRecords.ToArray())
+            IO.File.WriteAllLines(TheFileName, FailedRecords)
         End If
 
     End Sub
