@@ -448,7 +448,6 @@ Public Class DataPath
                 dbCmd.ExecuteNonQuery()
 
                 dbCmd = Nothing
-                dbConnection.Close()
                 Return True
             End Using
         Catch ex As Exception
@@ -563,10 +562,8 @@ Public Class DataPath
                         End If
 
                     End While
-                    reader.Dispose()
                 End Using
                 dbcmd.Dispose()
-                conn.Dispose()
                 Return databaseList
             End Using
         Catch
@@ -643,8 +640,6 @@ Public Class DataPath
 
                 dbCmd2 = Nothing
                 dbCmd = Nothing
-                dbConnection.Close()
-                dbConnection.Dispose()
                 Return True
             End Using
         Catch ex As Exception
@@ -669,8 +664,6 @@ Public Class DataPath
                 dbCmd.ExecuteNonQuery()
 
                 dbCmd = Nothing
-                dbConnection.Close()
-                dbConnection.Dispose()
                 Return True
             End Using
         Catch ex As Exception
@@ -693,8 +686,6 @@ Public Class DataPath
                 dbCmd.ExecuteNonQuery()
 
                 dbCmd = Nothing
-                dbConnection.Close()
-                dbConnection.Dispose()
                 Return True
             End Using
         Catch ex As Exception
