@@ -1481,8 +1481,7 @@ Public Class Transaction
                             'too early within the hour
                             result = CInt(Math.Truncate((currentShiftPartInTime - myDate).TotalMinutes))
                             ontimestatus = 1    'early
-                            ' Minutes here is the whole-minute part of the span, so seconds are
-                            ' dropped.
+                            ' The span is cut to whole minutes, so seconds are dropped.
                             Return result
                         Else
                             'too early more than an hour
