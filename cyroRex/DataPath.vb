@@ -413,13 +413,14 @@ Public Class DataPath
     Public Declare Function WNetGetConnection Lib "mpr.dll" Alias "WNetGetConnectionA" (ByVal lpszLocalName As String, ByVal lpszRemoteName As String, ByRef cbRemoteName As Integer) As Integer
 
     ''' <summary>
-    ''' Adds an Allow FullControl rule for "everyone". NoPropagateInherit limits inheritance to
+    ''' Adds an Allow FullControl rule for the current Windows user, the account that attaches
+    ''' the database under Integrated Security. NoPropagateInherit limits inheritance to
     ''' direct children only. It always returns True, so failures surface only as exceptions.
     ''' </summary>
     Public Function GrantAccess(ByVal fullPath As String) As Boolean
         Dim dInfo As New DirectoryInfo(fullPath)
         Dim dSecurity As DirectorySecurity = dInfo.GetAccessControl()
-        dSecurity.AddAccessRule(New FileSystemAccessRule("everyone", FileSystemRights.FullControl, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.NoPropagateInherit, AccessControlType.Allow))
+        dSecurity.AddAccessRule(New FileSystemAccessRule(Principal.WindowsIdentity.GetCurrent().User, FileSystemRights.FullControl, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.NoPropagateInherit, AccessControlType.Allow))
         dInfo.SetAccessControl(dSecurity)
         Return True
     End Function
