@@ -1,8 +1,9 @@
 Public Class DiaDataPath
 
     Private Sub DiaDataPath_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The label holds the pending choice until OK copies it back; Cancel discards it.
-        LblDefaultDataPath.Text = tpDataPath.DataFolder
+        ' The label holds the pending choice until OK copies it back; Cancel discards it. With no
+        ' folder set yet it keeps the designer's default location.
+        If tpDataPath.DataFolder <> "" Then LblDefaultDataPath.Text = tpDataPath.DataFolder
         ' Seeding the browser opens it at the current folder, so cancelling Browse leaves the
         ' label unchanged.
         FBDDataPath.SelectedPath = LblDefaultDataPath.Text
